@@ -1,0 +1,1 @@
+' Add any custom attributes after this line.
