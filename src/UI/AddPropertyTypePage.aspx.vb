@@ -18,8 +18,8 @@ Partial Public Class AddPropertyTypePage
   Protected WithEvents ScrollCoordinates As BaseClasses.Web.UI.WebControls.ScrollCoordinates
   Protected WithEvents PageSettings As BaseClasses.Web.UI.WebControls.BasePageSettings
   Protected WithEvents SkipNavigationLinks As BaseClasses.Web.UI.WebControls.HyperLink
-  Protected WithEvents PageHeader As ZaldaLin.UI.Controls.Header
-  Protected WithEvents Menu As ZaldaLin.UI.Controls.Menu
+  Protected WithEvents PageHeader As ZaldaLin.UI.Header
+  Protected WithEvents Menu As ZaldaLin.UI.Menu
   Protected WithEvents PropertyTypeDialogIcon As BaseClasses.Web.UI.WebControls.Image
   Protected WithEvents PropertyTypeDialogTitle As BaseClasses.Web.UI.WebControls.Literal
   Protected WithEvents IdLabel As BaseClasses.Web.UI.WebControls.Literal
@@ -51,17 +51,17 @@ Partial Public Class AddPropertyTypePage
   Protected WithEvents PropertyTotalItemsLabel As BaseClasses.Web.UI.WebControls.Label
   Protected WithEvents PropertySearchArea As BaseClasses.Web.UI.WebControls.SearchTextControl
   Protected WithEvents PropertySearchAreaTextBox As BaseClasses.Web.UI.WebControls.TextBox
-  Protected WithEvents PropertySearchButton As ZaldaLin.UI.Controls.ThemeButton
+  Protected WithEvents PropertySearchButton As ZaldaLin.UI.ThemeButton
   Protected WithEvents DescriptionLabel As BaseClasses.Web.UI.WebControls.Literal
   Protected WithEvents DescriptionFilter As BaseClasses.Web.UI.WebControls.FieldValueFilterControl
   Protected WithEvents DescriptionFilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
   Protected WithEvents GarageTypeIdLabel As BaseClasses.Web.UI.WebControls.Literal
   Protected WithEvents GarageTypeIdFilter As BaseClasses.Web.UI.WebControls.FieldValueFilterControl
   Protected WithEvents GarageTypeIdFilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
-  Protected WithEvents PropertyAddButton As ZaldaLin.UI.Controls.ThemeButton
-  Protected WithEvents PropertyDeleteButton As ZaldaLin.UI.Controls.ThemeButton
-  Protected WithEvents PropertyExportButton As ZaldaLin.UI.Controls.ThemeButton
-  Protected WithEvents PropertyPagination As ZaldaLin.UI.Controls.Pagination
+  Protected WithEvents PropertyAddButton As ZaldaLin.UI.ThemeButton
+  Protected WithEvents PropertyDeleteButton As ZaldaLin.UI.ThemeButton
+  Protected WithEvents PropertyExportButton As ZaldaLin.UI.ThemeButton
+  Protected WithEvents PropertyPagination As ZaldaLin.UI.Pagination
   ''' <summary>
   ''' Sortable headers pair a FieldSortControl with a LinkButton whose name adds Button. Keep both
   ''' names in step when renaming a column. The 1 suffix keeps this field distinct from
@@ -204,9 +204,9 @@ Partial Public Class AddPropertyTypePage
   Protected WithEvents ActiveLabelButton As BaseClasses.Web.UI.WebControls.LinkButton
   Protected WithEvents PropertyTableControlRecordRepeater0 As BaseClasses.Web.UI.WebControls.RecordRepeater
   Protected WithEvents PropertyTableControl As ZaldaLin.UI.Controls.AddPropertyTypePage.PropertyTableControl
-  Protected WithEvents SaveButton As ZaldaLin.UI.Controls.ThemeButton
-  Protected WithEvents CancelButton As ZaldaLin.UI.Controls.ThemeButton
-  Protected WithEvents PageFooter As ZaldaLin.UI.Controls.Footer
+  Protected WithEvents SaveButton As ZaldaLin.UI.ThemeButton
+  Protected WithEvents CancelButton As ZaldaLin.UI.ThemeButton
+  Protected WithEvents PageFooter As ZaldaLin.UI.Footer
   Protected WithEvents ValidationSummary1 As BaseClasses.Web.UI.WebControls.ValidationSummary
   Protected WithEvents Form1 As System.Web.UI.HtmlControls.HtmlForm
   Protected WithEvents Body1 As System.Web.UI.HtmlControls.HtmlGenericControl

@@ -98,7 +98,7 @@ Namespace UI
     End Property
 
 
-    Protected Function GetTable() As BaseTable
+    Protected Overloads Function GetTable() As BaseTable
       Dim tableClassName As String = Me.TableName
       Try
         Return BaseTable.CreateInstance(tableClassName)

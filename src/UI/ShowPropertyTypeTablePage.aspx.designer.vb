@@ -48,7 +48,7 @@ Partial Public Class ShowPropertyTypeTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents PageHeader As ZaldaLin.UI.Controls.Header
+    Protected WithEvents PageHeader As ZaldaLin.UI.Header
 
     '''<summary>
     '''Menu control.
@@ -57,7 +57,7 @@ Partial Public Class ShowPropertyTypeTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents Menu As ZaldaLin.UI.Controls.Menu
+    Protected WithEvents Menu As ZaldaLin.UI.Menu
 
     '''<summary>
     '''PropertyTypeTableIcon control.
@@ -120,7 +120,7 @@ Partial Public Class ShowPropertyTypeTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents PropertyTypeSearchButton As ZaldaLin.UI.Controls.ThemeButton
+    Protected WithEvents PropertyTypeSearchButton As ZaldaLin.UI.ThemeButton
 
     '''<summary>
     '''IdLabel control.
@@ -183,7 +183,7 @@ Partial Public Class ShowPropertyTypeTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents PropertyTypeNewButton As ZaldaLin.UI.Controls.ThemeButton
+    Protected WithEvents PropertyTypeNewButton As ZaldaLin.UI.ThemeButton
 
     '''<summary>
     '''PropertyTypeEditButton control.
@@ -192,7 +192,7 @@ Partial Public Class ShowPropertyTypeTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents PropertyTypeEditButton As ZaldaLin.UI.Controls.ThemeButton
+    Protected WithEvents PropertyTypeEditButton As ZaldaLin.UI.ThemeButton
 
     '''<summary>
     '''PropertyTypeDeleteButton control.
@@ -201,7 +201,7 @@ Partial Public Class ShowPropertyTypeTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents PropertyTypeDeleteButton As ZaldaLin.UI.Controls.ThemeButton
+    Protected WithEvents PropertyTypeDeleteButton As ZaldaLin.UI.ThemeButton
 
     '''<summary>
     '''PropertyTypeExportButton control.
@@ -210,7 +210,7 @@ Partial Public Class ShowPropertyTypeTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents PropertyTypeExportButton As ZaldaLin.UI.Controls.ThemeButton
+    Protected WithEvents PropertyTypeExportButton As ZaldaLin.UI.ThemeButton
 
     '''<summary>
     '''PropertyTypePagination control.
@@ -219,7 +219,7 @@ Partial Public Class ShowPropertyTypeTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents PropertyTypePagination As ZaldaLin.UI.Controls.Pagination
+    Protected WithEvents PropertyTypePagination As ZaldaLin.UI.Pagination
 
     '''<summary>
     '''IdLabel1 control.
@@ -282,7 +282,7 @@ Partial Public Class ShowPropertyTypeTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents PageFooter As ZaldaLin.UI.Controls.Footer
+    Protected WithEvents PageFooter As ZaldaLin.UI.Footer
 
     '''<summary>
     '''ValidationSummary1 control.

@@ -22,3 +22,18 @@ Public Interface IPrimaryKeyRecord
     Sub Create()
     Function GetID() As KeyValue
 End Interface
+
+''' <summary>A control that shows or edits records of one table.</summary>
+Public Interface IRecordComponent
+    ReadOnly Property TableName() As String
+End Interface
+
+''' <summary>A control that can hand over the record it shows.</summary>
+Public Interface IRecordSource
+    Function GetRecordData(ByVal readWrite As Boolean) As IRecord
+End Interface
+
+''' <summary>A control that acts on the events that buttons and other controls raise.</summary>
+Public Interface IEventConsumer
+    Sub OnApplicationEvent(ByVal args As ApplicationEventArgs)
+End Interface

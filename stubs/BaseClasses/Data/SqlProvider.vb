@@ -49,33 +49,60 @@ Namespace Data.SqlProvider
             Return command
         End Function
 
+        <ThreadStatic()> Private Shared _transaction As DbTransaction
+
+        ''' <summary>Until EndTransaction, every statement of this thread runs in one transaction.</summary>
+        Public Sub BeginTransaction()
+            If _transaction Is Nothing Then _transaction = OpenConnection().BeginTransaction()
+        End Sub
+
+        Public Shared Sub EndTransaction(ByVal commit As Boolean)
+            If _transaction Is Nothing Then Return
+            Dim connection As DbConnection = _transaction.Connection
+            If commit Then _transaction.Commit() Else _transaction.Rollback()
+            connection.Dispose()
+            _transaction = Nothing
+        End Sub
+
+        Private Function Run(Of T)(ByVal sql As String, ByVal parameters As IEnumerable(Of KeyValuePair(Of String, Object)), ByVal work As Func(Of DbCommand, T)) As T
+            If _transaction IsNot Nothing Then
+                Using command As DbCommand = CreateCommand(_transaction.Connection, sql, parameters)
+                    command.Transaction = _transaction
+                    Return work(command)
+                End Using
+            End If
+            Using connection As DbConnection = OpenConnection(), command As DbCommand = CreateCommand(connection, sql, parameters)
+                Return work(command)
+            End Using
+        End Function
+
         ''' <summary>Runs a query and returns its rows, each as the values of its columns.</summary>
         Public Function Query(ByVal sql As String, ByVal parameters As IEnumerable(Of KeyValuePair(Of String, Object))) As List(Of Object())
-            Dim rows As New List(Of Object())
-            Using connection As DbConnection = OpenConnection(), command As DbCommand = CreateCommand(connection, sql, parameters), reader As DbDataReader = command.ExecuteReader()
-                While reader.Read()
-                    Dim row(reader.FieldCount - 1) As Object
-                    reader.GetValues(row)
-                    rows.Add(row)
-                End While
-            End Using
-            Return rows
+            Return Run(sql, parameters, Function(command)
+                                            Dim rows As New List(Of Object())
+                                            Using reader As DbDataReader = command.ExecuteReader()
+                                                While reader.Read()
+                                                    Dim row(reader.FieldCount - 1) As Object
+                                                    reader.GetValues(row)
+                                                    rows.Add(row)
+                                                End While
+                                            End Using
+                                            Return rows
+                                        End Function)
         End Function
 
         Public Function ExecuteScalar(ByVal sql As String, ByVal parameters As IEnumerable(Of KeyValuePair(Of String, Object))) As Object
-            Using connection As DbConnection = OpenConnection(), command As DbCommand = CreateCommand(connection, sql, parameters)
-                Return command.ExecuteScalar()
-            End Using
+            Return Run(sql, parameters, Function(command) command.ExecuteScalar())
         End Function
 
         ''' <summary>Runs a statement; for an insert, returns the row id that the database gave it.</summary>
         Public Function Execute(ByVal sql As String, ByVal parameters As IEnumerable(Of KeyValuePair(Of String, Object))) As Long
-            Using connection As DbConnection = OpenConnection(), command As DbCommand = CreateCommand(connection, sql, parameters)
-                command.ExecuteNonQuery()
-                command.CommandText = "SELECT last_insert_rowid()"
-                command.Parameters.Clear()
-                Return Convert.ToInt64(command.ExecuteScalar())
-            End Using
+            Return Run(sql, parameters, Function(command)
+                                            command.ExecuteNonQuery()
+                                            command.CommandText = "SELECT last_insert_rowid()"
+                                            command.Parameters.Clear()
+                                            Return Convert.ToInt64(command.ExecuteScalar())
+                                        End Function)
         End Function
     End Class
 

@@ -116,9 +116,9 @@ Namespace UI.Controls.AddPropertyGarageTypePage
                 Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1CustomValidator"), BaseClasses.Web.UI.WebControls.CustomValidator)
             End Get
         End Property
-        Public ReadOnly Property Date1FvDsHyperLink() As ZaldaLin.UI.Controls.AddPropertyGarageTypePage.FvDsHyperLink
+        Public ReadOnly Property Date1FvDsHyperLink() As ZaldaLin.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1FvDsHyperLink"), ZaldaLin.UI.Controls.AddPropertyGarageTypePage.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1FvDsHyperLink"), ZaldaLin.UI.FvDsHyperLink)
             End Get
         End Property
         Public ReadOnly Property PropertyTypeId() As BaseClasses.Web.UI.WebControls.FieldValueDropDown
@@ -146,9 +146,9 @@ Namespace UI.Controls.AddPropertyGarageTypePage
                 Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PropertyTypeIdCustomValidator"), BaseClasses.Web.UI.WebControls.CustomValidator)
             End Get
         End Property
-        Public ReadOnly Property PropertyTypeIdFvLlsHyperLink() As ZaldaLin.UI.Controls.AddPropertyGarageTypePage.FvLlsHyperLink
+        Public ReadOnly Property PropertyTypeIdFvLlsHyperLink() As ZaldaLin.UI.FvLlsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PropertyTypeIdFvLlsHyperLink"), ZaldaLin.UI.Controls.AddPropertyGarageTypePage.FvLlsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PropertyTypeIdFvLlsHyperLink"), ZaldaLin.UI.FvLlsHyperLink)
             End Get
         End Property
         Public ReadOnly Property AddressLine1() As BaseClasses.Web.UI.WebControls.FieldValueTextBox

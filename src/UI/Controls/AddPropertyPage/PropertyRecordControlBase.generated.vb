@@ -30,7 +30,7 @@ Namespace UI.Controls.AddPropertyPage
 <PersistChildrenAttribute(true), ToolboxData("<{0}:PropertyRecordControl runat=server></{0}:PropertyRecordControl>"), System.ComponentModel.Designer("System.Web.UI.Design.ReadWriteControlDesigner, System.Design")> _
 Public Class PropertyRecordControl
 
-    Inherits ZaldaLin.UI.Controls.AddPropertyPage.BaseApplicationRecordControl
+    Inherits ZaldaLin.UI.BaseApplicationRecordControl
 
     #Region "Constructor. Event Hook-ups, etc."
 

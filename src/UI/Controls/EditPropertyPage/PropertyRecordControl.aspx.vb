@@ -236,9 +236,9 @@ Namespace UI.Controls.EditPropertyPage
         ''' of any other type throws on the cast. It is the only field-level link on a text-box
         ''' field in this record.
         ''' </summary>
-        Public ReadOnly Property Date1FvDsHyperLink() As Global.ZaldaLin.UI.Controls.FvDsHyperLink
+        Public ReadOnly Property Date1FvDsHyperLink() As Global.ZaldaLin.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1FvDsHyperLink"), Global.ZaldaLin.UI.Controls.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1FvDsHyperLink"), Global.ZaldaLin.UI.FvDsHyperLink)
             End Get
         End Property
 
@@ -286,9 +286,9 @@ Namespace UI.Controls.EditPropertyPage
         ''' The property type link is typed as the application's own FvLlsHyperLink class. A control
         ''' with this ID of another type throws on the cast.
         ''' </summary>
-        Public ReadOnly Property PropertyTypeIdFvLlsHyperLink() As Global.ZaldaLin.UI.Controls.FvLlsHyperLink
+        Public ReadOnly Property PropertyTypeIdFvLlsHyperLink() As Global.ZaldaLin.UI.FvLlsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PropertyTypeIdFvLlsHyperLink"), Global.ZaldaLin.UI.Controls.FvLlsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PropertyTypeIdFvLlsHyperLink"), Global.ZaldaLin.UI.FvLlsHyperLink)
             End Get
         End Property
 
@@ -336,9 +336,9 @@ Namespace UI.Controls.EditPropertyPage
         ''' This FvLlsHyperLink belongs to the garage type drop-down. It is looked up independently
         ''' of the one for the property type.
         ''' </summary>
-        Public ReadOnly Property GarageTypeIdFvLlsHyperLink() As Global.ZaldaLin.UI.Controls.FvLlsHyperLink
+        Public ReadOnly Property GarageTypeIdFvLlsHyperLink() As Global.ZaldaLin.UI.FvLlsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "GarageTypeIdFvLlsHyperLink"), Global.ZaldaLin.UI.Controls.FvLlsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "GarageTypeIdFvLlsHyperLink"), Global.ZaldaLin.UI.FvLlsHyperLink)
             End Get
         End Property
 

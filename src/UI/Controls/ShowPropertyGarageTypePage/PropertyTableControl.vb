@@ -27,7 +27,7 @@ Namespace UI.Controls.ShowPropertyGarageTypePage
  System.Web.UI.ToolboxData("<{0}:PropertyTableControl runat=server></{0}:PropertyTableControl>"), _
  System.ComponentModel.Designer("System.Web.UI.Design.ReadWriteControlDesigner, System.Design")> _
 Public Class PropertyTableControl
-        Inherits ZaldaLin.UI.Controls.ShowPropertyGarageTypePage.BaseApplicationTableControl
+        Inherits ZaldaLin.UI.BaseApplicationTableControl
 
 #End Region
 

@@ -29,7 +29,7 @@ Namespace UI.Controls.ShowPropertyGarageTypePage
 <Designer("System.Web.UI.Design.ReadWriteControlDesigner, System.Design"), _
  PersistChildren(True), _
  ToolboxData("<{0}:PropertyTableControlRecordControl runat=server></{0}:PropertyTableControlRecordControl>")> _
-Class PropertyTableControlRecordControl
+Public Class PropertyTableControlRecordControl
         Inherits BaseApplicationRecordControl
 
 #Region "Constructors"

@@ -31,7 +31,7 @@ Namespace UI.Controls.ShowPropertyGarageTypeTablePage
 <ToolboxData("<{0}:PropertyGarageTypeTableControl runat=server></{0}:PropertyGarageTypeTableControl>"), _
  Designer("System.Web.UI.Design.ReadWriteControlDesigner, System.Design"), _
  PersistChildren(True)> _
-Class PropertyGarageTypeTableControl
+Public Class PropertyGarageTypeTableControl
         Inherits BaseApplicationTableControl
 
 #Region "Constructors"

@@ -29,7 +29,7 @@ Namespace UI.Controls.ShowPropertyGarageTypeTablePage
 <ToolboxData("<{0}:PropertyGarageTypeTableControlRecordControl runat=server></{0}:PropertyGarageTypeTableControlRecordControl>"), _
  Designer("System.Web.UI.Design.ReadWriteControlDesigner, System.Design"), _
  PersistChildren(True)> _
-Class PropertyGarageTypeTableControlRecordControl
+Public Class PropertyGarageTypeTableControlRecordControl
         Inherits BaseApplicationRecordControl
 
 #Region "Constructors"
