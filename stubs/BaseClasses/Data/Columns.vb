@@ -184,7 +184,7 @@ Namespace Data
     Public Class UsaStateColumn
         Inherits StringColumn
 
-        Private Const States As String = "AL AK AZ AR CA CO CT DE DC FL GA HI ID IL IN IA KS KY LA ME MD MA MI MN MS MO MT NE NV NH NJ NM NY NC ND OH OK OR PA RI SC SD TN TX UT VT VA WA WV WI WY AS GU MP PR VI"
+        Public Const States As String = "AL AK AZ AR CA CO CT DE DC FL GA HI ID IL IN IA KS KY LA ME MD MA MI MN MS MO MT NE NV NH NJ NM NY NC ND OH OK OR PA RI SC SD TN TX UT VT VA WA WV WI WY AS GU MP PR VI"
 
         Protected Overrides Function ParseText(ByVal text As String) As Object
             Dim code As String = text.ToUpperInvariant()

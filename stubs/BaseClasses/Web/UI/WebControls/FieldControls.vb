@@ -128,7 +128,7 @@ Namespace Web.UI.WebControls
         End Sub
     End Class
 
-    ''' <summary>A drop-down of the rows a foreign key may point at, or of the values present.</summary>
+    ''' <summary>A drop-down of the rows a foreign key may point at, of the states, or of the values present.</summary>
     Public Class FieldValueDropDown
         Inherits DropDownList
         Implements IFieldInput
@@ -150,7 +150,9 @@ Namespace Web.UI.WebControls
         Protected Overrides Sub OnDataBinding(ByVal e As EventArgs)
             MyBase.OnDataBinding(e)
             Dim table As BaseTable = If(Column.IsForeignKey, Nothing, MiscUtils.FindAncestor(Of RecordControl)(Me).GetTable())
-            Fill(Me, "Please Select", Choices(Column, table, Nothing), ValueOf(Me, Column).ToString())
+            Dim list As List(Of KeyValuePair(Of String, String)) = If(TypeOf Column Is UsaStateColumn, _
+                UsaStateColumn.States.Split(" "c).Select(Function(s) New KeyValuePair(Of String, String)(s, s)).ToList(), Choices(Column, table, Nothing))
+            Fill(Me, "Please Select", list, ValueOf(Me, Column).ToString())
         End Sub
     End Class
 
