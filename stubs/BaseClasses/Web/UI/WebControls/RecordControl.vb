@@ -86,7 +86,7 @@ Namespace Web.UI.WebControls
         ''' <summary>Saves what the user typed into the record, then the rows of the tables inside it.</summary>
         Public Overridable Sub SaveData()
             Dim record As IRecord = GetRecordData(True)
-            If GetInputs().Count > 0 Then
+            If GetInputs().Count > 0 OrElse RecordKey = "" Then
                 ApplyInputs(record)
                 record.Save()
                 SetRecord(record)

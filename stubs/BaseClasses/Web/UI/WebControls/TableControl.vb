@@ -239,7 +239,7 @@ Namespace Web.UI.WebControls
             DeletedKeys.Clear()
             Dim parentRecord As IRecord = parent.GetRecordData(True)
             Dim link As BaseColumn = ForeignKeyTo(parent.GetTable())
-            For Each row As RecordControl In Rows().Where(Function(r) r.GetInputs().Count > 0)
+            For Each row As RecordControl In Rows().Where(Function(r) r.GetInputs().Count > 0 OrElse r.RecordKey = "")
                 row.GetRecordData(True).SetValue(parentRecord.GetValue(parentRecord.TableAccess.TableDefinition.ColumnList.GetByAnyName(link.ForeignKeyColumn)), link)
                 row.SaveData()
             Next
