@@ -12,7 +12,7 @@ run=/tmp/zaldalin-$port
 [ -f "$root/App_Data/ZaldaLin.db" ] || sqlite3 "$root/App_Data/ZaldaLin.db" < "$root/App_Data/schema.sql"
 mkdir -p "$run"
 sed -e "s#@RUN@#$run#g; s#@PORT@#$port#g; s#@FCGI@#$fcgi#g; s#@ROOT@#$root#g" "$here/nginx.conf" > "$run/nginx.conf"
-MONO_IOMAP=all nohup fastcgi-mono-server4 /applications=/:"$root" /socket=tcp:127.0.0.1:$fcgi > "$run/fastcgi.log" 2>&1 &
+MONO_IOMAP=all MONO_URI_DOTNETRELATIVEORABSOLUTE=true nohup fastcgi-mono-server4 /applications=/:"$root" /socket=tcp:127.0.0.1:$fcgi > "$run/fastcgi.log" 2>&1 &
 echo $! > "$run/fastcgi.pid"
 nginx -c "$run/nginx.conf"
 echo "ZaldaLin: http://127.0.0.1:$port/ (stop: bash $here/stop.sh)"

@@ -14,6 +14,7 @@ Public Class WebSession
     Public Property Status As Integer
     Public Property Location As String
     Public Property ContentType As String
+    Public Property SetCookies As String = ""
 
     Public Sub New()
         TestSite.Use()
@@ -41,6 +42,7 @@ Public Class WebSession
             Status = CInt(response.StatusCode)
             Location = response.Headers("Location")
             ContentType = response.ContentType
+            SetCookies = If(response.Headers("Set-Cookie"), "")
             Body = New StreamReader(response.GetResponseStream()).ReadToEnd()
         End Using
         If ContentType.StartsWith("text/html") AndAlso Status = 200 Then Html = Body
