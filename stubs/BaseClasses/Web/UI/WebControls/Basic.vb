@@ -135,8 +135,8 @@ Namespace Web.UI.WebControls
         End Function
     End Class
 
-    ''' <summary>The text is no longer than its column allows.</summary>
-    Public Class TextBoxMaxLengthValidator
+    ''' <summary>A validator, on the server, of the text of a field control by its column's rules.</summary>
+    Public MustInherit Class FieldRuleValidator
         Inherits System.Web.UI.WebControls.BaseValidator
 
         Public Sub New()
@@ -146,6 +146,11 @@ Namespace Web.UI.WebControls
         Protected Overrides Function ControlPropertiesValid() As Boolean
             Return FieldOf(Me) IsNot Nothing
         End Function
+    End Class
+
+    ''' <summary>The text is no longer than its column allows.</summary>
+    Public Class TextBoxMaxLengthValidator
+        Inherits FieldRuleValidator
 
         Protected Overrides Function EvaluateIsValid() As Boolean
             Dim field As IFieldInput = FieldOf(Me)
@@ -156,15 +161,7 @@ Namespace Web.UI.WebControls
 
     ''' <summary>The text is a value of its column's kind: a number, a date, an email address...</summary>
     Public Class FieldValueValidator
-        Inherits System.Web.UI.WebControls.BaseValidator
-
-        Public Sub New()
-            EnableClientScript = False
-        End Sub
-
-        Protected Overrides Function ControlPropertiesValid() As Boolean
-            Return FieldOf(Me) IsNot Nothing
-        End Function
+        Inherits FieldRuleValidator
 
         Protected Overrides Function EvaluateIsValid() As Boolean
             Dim field As IFieldInput = FieldOf(Me)
