@@ -17,10 +17,6 @@ Public Class GarageTypePagesTests
         rec.Save()
     End Sub
 
-    Private Function RowFields(ByVal id As String) As List(Of String)
-        Return _web.Fields().Keys.Where(Function(k) k.EndsWith("$" & id)).OrderBy(Function(k) k).ToList()
-    End Function
-
     <Fact>
     Public Sub ListShowsTheTypesAndTheMenuReachesIt()
         _web.Get("/UI/ShowPropertyTypeTablePage.aspx").Post("Menu$_Menu3MenuItem$_Button")
@@ -42,7 +38,7 @@ Public Class GarageTypePagesTests
     Public Sub AddPageGivesItsNewRowsTheKeyThatTheDatabaseGaveTheType()
         _web.Get("/UI/AddPropertyGarageTypePage.aspx").Post("PropertyAddButton$_Button")
         _web.Post("SaveButton$_Button", New Dictionary(Of String, String) From {
-            {"Type", "Tandem"}, {RowFields("Description")(0), "Long house"}, {RowFields("PropertyTypeId")(0), "31"}})
+            {"Type", "Tandem"}, {_web.RowFields("Description")(0), "Long house"}, {_web.RowFields("PropertyTypeId")(0), "31"}})
         Assert.Equal(302, _web.Status)
         Dim tandem As PropertyGarageTypeRecord = PropertyGarageTypeTable.GetRecord("Type = 'Tandem'")
         Assert.Equal(tandem.Id0, PropertyTable.GetRecord("Description = 'Long house'").GarageTypeId)
@@ -51,7 +47,7 @@ Public Class GarageTypePagesTests
     <Fact>
     Public Sub EditPageUpdatesTheTypeAndItsRows()
         _web.Get("/UI/EditPropertyGarageTypePage.aspx?PropertyGarageType=" & _carport)
-        _web.Post("SaveButton$_Button", New Dictionary(Of String, String) From {{"Type", "Open carport"}, {RowFields("Description")(0), "Restored barn"}})
+        _web.Post("SaveButton$_Button", New Dictionary(Of String, String) From {{"Type", "Open carport"}, {_web.RowFields("Description")(0), "Restored barn"}})
         Assert.Equal(302, _web.Status)
         Assert.Equal("Open carport", PropertyGarageTypeTable.Instance.GetRecord(_carport.ToString(), False).Type)
         Assert.Equal(_carport, PropertyTable.GetRecord("Description = 'Restored barn'").GarageTypeId)

@@ -22,11 +22,6 @@ Public Class PropertyTypePagesTests
         rec.Save()
     End Sub
 
-    ''' <summary>The form names of a field in every property row, in row order.</summary>
-    Private Function RowFields(ByVal id As String) As List(Of String)
-        Return _web.Fields().Keys.Where(Function(k) k.EndsWith("$" & id)).OrderBy(Function(k) k).ToList()
-    End Function
-
     Private Function Descriptions(ByVal typeId As Integer) As String()
         Return PropertyTable.GetRecords("PropertyTypeId = " & typeId).Select(Function(r) r.Description).OrderBy(Function(d) d).ToArray()
     End Function
@@ -50,9 +45,9 @@ Public Class PropertyTypePagesTests
     <Fact>
     Public Sub AddPageSavesTheTypeAndItsNewPropertyRowsTogether()
         _web.Get("/UI/AddPropertyTypePage.aspx").Post("PropertyAddButton$_Button").Post("PropertyAddButton$_Button")
-        Dim rows As List(Of String) = RowFields("Description")
+        Dim rows As List(Of String) = _web.RowFields("Description")
         _web.Post("SaveButton$_Button", New Dictionary(Of String, String) From {
-            {"Id1", "23"}, {"Type", "Castle"}, {rows(0), "Keep"}, {rows(1), "Tower"}, {RowFields("GarageTypeId")(1), PropertyGarageTypeTable.GetRecord("Type = 'Attached'").Id0.ToString()}})
+            {"Id1", "23"}, {"Type", "Castle"}, {rows(0), "Keep"}, {rows(1), "Tower"}, {_web.RowFields("GarageTypeId")(1), PropertyGarageTypeTable.GetRecord("Type = 'Attached'").Id0.ToString()}})
         Assert.Equal(302, _web.Status)
         Assert.Equal("Castle", PropertyTypeTable.Instance.GetRecord("23", False).Type)
         Assert.Equal({"Keep", "Tower"}, Descriptions(23))
@@ -63,11 +58,11 @@ Public Class PropertyTypePagesTests
     Public Sub EditPageChangesTheTypeRemovesADeletedRowAndCreatesAnAddedOne()
         _web.Get("/UI/EditPropertyTypePage.aspx?PropertyType=21")
         Assert.Equal("Chalet", _web.Fields()("Type"))
-        Assert.Equal("Alpine view", _web.Fields()(RowFields("Description")(0)))
+        Assert.Equal("Alpine view", _web.Fields()(_web.RowFields("Description")(0)))
         _web.Post("PropertyDeleteButton$_Button", New Dictionary(Of String, String) From {{"PropertyTableControlRecordRepeater0$ctl00$PropertyRecordRowSelection", "PropertyRecordRowSelection"}})
-        Assert.Single(RowFields("Description"))
+        Assert.Single(_web.RowFields("Description"))
         _web.Post("PropertyAddButton$_Button")
-        _web.Post("SaveButton$_Button", New Dictionary(Of String, String) From {{"Type", "Mountain chalet"}, {RowFields("Description")(1), "Cabin in the woods"}})
+        _web.Post("SaveButton$_Button", New Dictionary(Of String, String) From {{"Type", "Mountain chalet"}, {_web.RowFields("Description")(1), "Cabin in the woods"}})
         Assert.Equal(302, _web.Status)
         Assert.Equal("Mountain chalet", PropertyTypeTable.Instance.GetRecord("21", False).Type)
         Assert.Equal({"Cabin in the woods", "Ski lodge"}, Descriptions(21))

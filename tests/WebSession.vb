@@ -112,9 +112,9 @@ Public Class WebSession
         Return Regex.Replace(WebUtility.HtmlDecode(t), "\s+", " ")
     End Function
 
-    ''' <summary>The form name of the control whose name ends with the given ID.</summary>
-    Public Function FormName(ByVal id As String) As String
-        Return Regex.Matches(Html, "name=""([^""]*\$)?" & Regex.Escape(id) & """").Cast(Of Match)().Select(Function(m) m.Groups(1).Value & id).First()
+    ''' <summary>The form names of a field in every row of a table, in row order.</summary>
+    Public Function RowFields(ByVal id As String) As List(Of String)
+        Return Fields().Keys.Where(Function(k) k.EndsWith("$" & id)).OrderBy(Function(k) k).ToList()
     End Function
 
     ''' <summary>The form names of the controls of the rows whose text contains the given text.</summary>

@@ -172,10 +172,15 @@ Namespace Data
             Return table
         End Function
 
+        ''' <summary>The columns that an insert or update writes: not identity, not read-only.</summary>
+        Private Function WritableColumns() As IEnumerable(Of BaseColumn)
+            Return TableDefinition.ColumnList.Where(Function(col) Not col.IsIdentity AndAlso Not col.IsReadOnly)
+        End Function
+
         Friend Sub Insert(ByVal rec As PrimaryKeyRecord)
             Dim f As New SqlFilter("")
             Dim names As New List(Of String), values As New List(Of String)
-            For Each c As BaseColumn In TableDefinition.ColumnList.Where(Function(col) Not col.IsIdentity AndAlso Not col.IsReadOnly)
+            For Each c As BaseColumn In WritableColumns()
                 names.Add("[" & c.Name & "]")
                 values.Add(f.AddParameter(rec.GetValue(c).Value))
             Next
@@ -188,7 +193,7 @@ Namespace Data
         Friend Sub Update(ByVal rec As PrimaryKeyRecord, ByVal key As KeyValue)
             Dim f As New SqlFilter("")
             Dim sets As New List(Of String)
-            For Each c As BaseColumn In TableDefinition.ColumnList.Where(Function(col) Not col.IsIdentity AndAlso Not col.IsReadOnly)
+            For Each c As BaseColumn In WritableColumns()
                 sets.Add("[" & c.Name & "] = " & f.AddParameter(rec.GetValue(c).Value))
             Next
             If sets.Count = 0 Then Return

@@ -46,6 +46,12 @@ Namespace Web.UI.WebControls
             Return column.ToDisplayString(value)
         End Function
 
+        ''' <summary>The display text of the field's column in its record, encoded for HTML.</summary>
+        Friend Function EncodedDisplayText(ByVal field As Control, ByVal columnName As String) As String
+            Dim column As BaseColumn = ColumnOf(field, columnName)
+            Return HttpUtility.HtmlEncode(DisplayText(column, ValueOf(field, column)))
+        End Function
+
         ''' <summary>
         ''' The choices of a column as (text, value): with no table, the rows that its foreign key may
         ''' point at; else the values present in the table's rows that the filter selects.
@@ -86,8 +92,7 @@ Namespace Web.UI.WebControls
 
         Protected Overrides Sub OnDataBinding(ByVal e As EventArgs)
             MyBase.OnDataBinding(e)
-            Dim column As BaseColumn = ColumnOf(Me, ColumnName)
-            Text = HttpUtility.HtmlEncode(DisplayText(column, ValueOf(Me, column)))
+            Text = EncodedDisplayText(Me, ColumnName)
         End Sub
     End Class
 
@@ -98,8 +103,7 @@ Namespace Web.UI.WebControls
 
         Protected Overrides Sub OnDataBinding(ByVal e As EventArgs)
             MyBase.OnDataBinding(e)
-            Dim column As BaseColumn = ColumnOf(Me, ColumnName)
-            Text = HttpUtility.HtmlEncode(DisplayText(column, ValueOf(Me, column)))
+            Text = EncodedDisplayText(Me, ColumnName)
         End Sub
     End Class
 
@@ -123,8 +127,9 @@ Namespace Web.UI.WebControls
 
         Protected Overrides Sub OnDataBinding(ByVal e As EventArgs)
             MyBase.OnDataBinding(e)
-            Dim value As ColumnValue = ValueOf(Me, Column)
-            Text = If(TypeOf Column Is DateColumn OrElse TypeOf Column Is BooleanColumn, Column.ToDisplayString(value), value.ToString())
+            Dim c As BaseColumn = Column
+            Dim value As ColumnValue = ValueOf(Me, c)
+            Text = If(TypeOf c Is DateColumn OrElse TypeOf c Is BooleanColumn, c.ToDisplayString(value), value.ToString())
         End Sub
     End Class
 
@@ -232,9 +237,9 @@ Namespace Web.UI.WebControls
 
         Protected Overrides Sub OnDataBinding(ByVal e As EventArgs)
             MyBase.OnDataBinding(e)
-            Dim table As TableControl = MiscUtils.FindAncestor(Of TableControl)(Me)
-            Dim column As BaseColumn = table.GetTable().TableDefinition.ColumnList.GetByAnyName(ColumnName)
-            Fill(DropDown, "All", Choices(column, table.GetTable(), table.ParentFilter()), DropDown.SelectedValue)
+            Dim tableControl As TableControl = MiscUtils.FindAncestor(Of TableControl)(Me)
+            Dim table As BaseTable = tableControl.GetTable()
+            Fill(DropDown, "All", Choices(table.TableDefinition.ColumnList.GetByAnyName(ColumnName), table, tableControl.ParentFilter()), DropDown.SelectedValue)
         End Sub
 
         Public Function GetFilter(ByVal table As BaseTable) As SqlFilter

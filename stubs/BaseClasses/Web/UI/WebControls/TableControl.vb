@@ -204,18 +204,20 @@ Namespace Web.UI.WebControls
                     End If
                 Case ApplicationEventArgs.EventTypes.Export
                     Dim response As HttpResponse = Page.Response
+                    Dim table As BaseTable = GetTable()
                     response.Clear()
                     response.ContentType = "text/csv"
-                    response.AddHeader("Content-Disposition", "attachment; filename=" & GetTable().TableDefinition.TableName & ".csv")
-                    response.Write(GetTable().ExportRecordData(CurrentFilter()))
+                    response.AddHeader("Content-Disposition", "attachment; filename=" & table.TableDefinition.TableName & ".csv")
+                    response.Write(table.ExportRecordData(CurrentFilter()))
                     response.End()
                 Case ApplicationEventArgs.EventTypes.Redirect
+                    Dim selected As RecordControl = CType(GetSelectedRecordComponent(), RecordControl)
                     If Not args.RedirectUrl.Contains("{0}") Then
                         args.Handled = False
-                    ElseIf GetSelectedRecordComponent() Is Nothing Then
+                    ElseIf selected Is Nothing Then
                         CType(Page, BasePage).ShowError("Please select a record.")
                     Else
-                        Page.Response.Redirect(String.Format(args.RedirectUrl, HttpUtility.UrlEncode(CType(GetSelectedRecordComponent(), RecordControl).RecordKey)), False)
+                        Page.Response.Redirect(String.Format(args.RedirectUrl, HttpUtility.UrlEncode(selected.RecordKey)), False)
                     End If
                     Return
                 Case Else
