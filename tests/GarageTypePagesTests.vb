@@ -37,11 +37,13 @@ Public Class GarageTypePagesTests
     <Fact>
     Public Sub AddPageGivesItsNewRowsTheKeyThatTheDatabaseGaveTheType()
         _web.Get("/UI/AddPropertyGarageTypePage.aspx").Post("PropertyAddButton$_Button")
+        Assert.Equal("text/html; charset=utf-8", _web.ContentType.ToLowerInvariant())
         _web.Post("SaveButton$_Button", New Dictionary(Of String, String) From {
-            {"Type", "Tandem"}, {_web.RowFields("Description")(0), "Long house"}, {_web.RowFields("PropertyTypeId")(0), "31"}})
+            {"Type", "Café garage"}, {_web.RowFields("Description")(0), "Long house"}, {_web.RowFields("PropertyTypeId")(0), "31"}})
         Assert.Equal(302, _web.Status)
-        Dim tandem As PropertyGarageTypeRecord = PropertyGarageTypeTable.GetRecord("Type = 'Tandem'")
-        Assert.Equal(tandem.Id0, PropertyTable.GetRecord("Description = 'Long house'").GarageTypeId)
+        Dim cafe As PropertyGarageTypeRecord = PropertyGarageTypeTable.GetRecord("Type = 'Café garage'")
+        Assert.Equal(cafe.Id0, PropertyTable.GetRecord("Description = 'Long house'").GarageTypeId)
+        Assert.EndsWith("Underground Café garage © ZaldaLin", _web.Get("/UI/ShowPropertyGarageTypeTablePage.aspx").Text().Trim())
     End Sub
 
     <Fact>
