@@ -6,13 +6,5 @@ Namespace UI
 Public Class ShowPropertyPage
     Inherits BaseApplicationPage
     Implements System.Web.SessionState.IRequiresSessionState
-
-    Public Sub New()
-        Me.AddSpecialEventHookUps()
-    End Sub
-
-    Public Sub AddSpecialEventHookUps()
-    End Sub
-
 End Class
 End Namespace
