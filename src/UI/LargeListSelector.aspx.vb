@@ -102,7 +102,7 @@ Namespace UI
       Dim tableClassName As String = Me.TableName
       Try
         Return BaseTable.CreateInstance(tableClassName)
-      Catch
+      Catch When tableClassName IsNot Nothing
         ' The standard table class name failed, so the table name may not be a valid
         ' identifier. In that case, we will try to construct a different table class
         ' name with a prefix.
