@@ -105,7 +105,7 @@ Namespace UI
         End If
       End If
       If errMsg <> "" Then
-        LoginMsg.Text = errMsg
+        LoginMsg.Text = Server.HtmlEncode(errMsg).Replace("&lt;br&gt;", "<br>")
       ElseIf SuccessURL <> "" Then 'no error means auto-login
         LoginMsg.Text = "You do not have a valid session.<br> Please sign in to continue."
       Else 'no error means auto-login fail
@@ -182,12 +182,12 @@ Namespace UI
       Server.UrlEncode(message)
 
       If Not SuccessURLParam Is Nothing AndAlso Not SuccessURLParam.Trim().Length = 0 Then
-        url = url & "&" & SuccessURLParam & "=" & SuccessURL
+        url = url & "&" & SuccessURLParam & "=" & Server.UrlEncode(SuccessURL)
       End If
 
       'add user name for convenient
       If (Not loginName Is Nothing) AndAlso loginName.Trim() <> "" Then
-        url &= "&UserName=" & loginName.Trim()
+        url &= "&UserName=" & Server.UrlEncode(loginName.Trim())
       End If
 
       'use current mode
