@@ -27,6 +27,16 @@ Public Class SignInTests
     End Sub
 
     <Fact>
+    Public Sub WrongPasswordKeepsTheWholeReturnUrlAndTheNameAsTyped()
+        _web.Get("/UI/SignIn.aspx?ReturnUrl=%2FUI%2FShowPropertyTablePage.aspx%3Fa%3D1%26b%3D2")
+        SignIn("R&D team", "guess")
+        _web.Follow()
+        Assert.Equal("R&D team", _web.Fields()("SignInControl$UserName"))
+        SignIn("admin", "zaldalin")
+        Assert.Equal("/UI/ShowPropertyTablePage.aspx?a=1&b=2", _web.Location)
+    End Sub
+
+    <Fact>
     Public Sub EmptyNameShowsTheInvalidLoginMessage()
         _web.Get("/UI/SignIn.aspx")
         SignIn("", "zaldalin")
