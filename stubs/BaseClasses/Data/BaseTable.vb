@@ -83,9 +83,10 @@ Namespace Data
         Public Property ApplicationName As String
         Public Property DataAdapter As MicrosoftDynamicSQLAdapter
 
-        ''' <summary>The table class that an assembly-qualified name names: its Instance, or a new one.</summary>
+        ''' <summary>The table class that an assembly-qualified name names: its Instance, or a new one. No other type is made.</summary>
         Public Shared Function CreateInstance(ByVal className As String) As BaseTable
             Dim t As Type = Type.GetType(className, True, True)
+            If Not GetType(BaseTable).IsAssignableFrom(t) Then Throw New InvalidCastException(className & " is not a table class.")
             Dim instance As Reflection.FieldInfo = t.GetField("Instance", Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static)
             If instance IsNot Nothing Then Return CType(instance.GetValue(Nothing), BaseTable)
             Return CType(Activator.CreateInstance(t, True), BaseTable)
